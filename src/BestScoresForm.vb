@@ -22,7 +22,7 @@ Public Class BestScoresForm
         'the open text method opens the file named file.txt for reading
 
         StreamReaderFile.ReadLine()
-        ' The file layout is one line for the course, one line for par, then 18 hole scores, the
+        ' The file layout is one line for the name, one for the course, then 18 hole scores, the
         ' front total, the back total and the course total. These first two lines are skipped here
         ' and read again before the file is rewritten.
         StreamReaderFile.ReadLine()
@@ -473,13 +473,13 @@ Public Class BestScoresForm
             'the saved course total is shown on the best_score
             'form
             StreamReaderFile = IO.File.OpenText(SharedClass.strFileName)
-            ' The file is read again because the first reader skipped the course and par lines
+            ' The file is read again because the first reader skipped the name and course lines
             ' without keeping them. This has to happen before CreateText below, which empties the
             ' file, or those two lines would be lost.
-            Dim strCourse As String = StreamReaderFile.ReadLine()
+            Dim strName As String = StreamReaderFile.ReadLine()
             'this variable holds the first line of the file
 
-            Dim strPar As String = StreamReaderFile.ReadLine()
+            Dim strCourse As String = StreamReaderFile.ReadLine()
             'this variable holds the second line of the file
             StreamReaderFile.Close()
 
@@ -489,8 +489,8 @@ Public Class BestScoresForm
 
             'this writes the first two lines back and then the best
             'scores shown in the labels into the lines in the text file
+            newStreamWriterFile.WriteLine(strName)
             newStreamWriterFile.WriteLine(strCourse)
-            newStreamWriterFile.WriteLine(strPar)
 
             ' Write order must match the read order above: holes 1-18, then the front, back and
             ' course totals. Whatever the labels show at this point becomes the saved best scores.
