@@ -36,9 +36,6 @@ Public Class ScorekeeperForm
     'Clears data the from text boxes
     Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         
-        'Declare a constant
-        Const blnTrue As Boolean = True
-
         'Declare variables
         Dim ctrControl As Control
 
@@ -51,13 +48,13 @@ Public Class ScorekeeperForm
 
         'Clear all of the old scores from the text boxes in the back nine gropu box
         For Each ctrControl In BackNineGroupBox.Controls
-            If TypeOf ctrControl Is TextBox = blnTrue Then
+            If TypeOf ctrControl Is TextBox Then
                 CType(ctrControl, TextBox).Text = ""
             End If
         Next
 
         'Disable/Enable text boxes according to which radio button is selected at the time
-        If FrontNineRadioButton.Checked = blnTrue Then
+        If FrontNineRadioButton.Checked Then
             ' Exactly one radio button is checked, so exactly one of the three blocks below sets
             ' the enabled state.
             For Each ctrControl In FrontNineGroupBox.Controls
@@ -66,38 +63,38 @@ Public Class ScorekeeperForm
                 End If
             Next
             For Each ctrControl In BackNineGroupBox.Controls
-                If TypeOf ctrControl Is TextBox = blnTrue Then
+                If TypeOf ctrControl Is TextBox Then
                     ctrControl.Enabled = False
                 End If
             Next
         End If
-        If BackNineRadioButton.Checked = blnTrue Then
+        If BackNineRadioButton.Checked Then
             For Each ctrControl In FrontNineGroupBox.Controls
                 If TypeOf ctrControl Is TextBox Then
                     ctrControl.Enabled = False
                 End If
             Next
             For Each ctrControl In BackNineGroupBox.Controls
-                If TypeOf ctrControl Is TextBox = blnTrue Then
+                If TypeOf ctrControl Is TextBox Then
                     ctrControl.Enabled = True
                 End If
             Next
         End If
-        If BothRadioButton.Checked = blnTrue Then
+        If BothRadioButton.Checked Then
             For Each ctrControl In FrontNineGroupBox.Controls
                 If TypeOf ctrControl Is TextBox Then
                     ctrControl.Enabled = True
                 End If
             Next
             For Each ctrControl In BackNineGroupBox.Controls
-                If TypeOf ctrControl Is TextBox = blnTrue Then
+                If TypeOf ctrControl Is TextBox Then
                     ctrControl.Enabled = True
                 End If
             Next
         End If
 
         'Set the focus on the first text box on the selected nine or both nines
-        If FrontNineRadioButton.Checked = blnTrue Or BothRadioButton.Checked = blnTrue Then
+        If FrontNineRadioButton.Checked Or BothRadioButton.Checked Then
             ' With Both selected, entry starts on hole 1.
             Hole1TextBox.Focus()
         Else
@@ -207,9 +204,6 @@ Public Class ScorekeeperForm
     'Checks to see if all of the text boxes have scores entered into them and then hides the user input text box controls to display the top scores
     Private Sub EnterScoreButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnterScoreButton.Click
 
-        'Declare constant
-        Const blnTrue As Boolean = True
-
         'Declare variables
         Dim blnError As Boolean
         Dim ctrControl As Control
@@ -217,7 +211,7 @@ Public Class ScorekeeperForm
         Dim frmBestScores As BestScoresForm
 
         'See if you need to check the text boxes for the front nine
-        If FrontNineRadioButton.Checked = blnTrue Or BothRadioButton.Checked = blnTrue Then
+        If FrontNineRadioButton.Checked Or BothRadioButton.Checked Then
 
             'Loop through the text boxes on the front nine group box and check to see if data has been entered or not
             For Each ctrControl In FrontNineGroupBox.Controls
@@ -236,7 +230,7 @@ Public Class ScorekeeperForm
         End If
 
         'See if you need to check the text boxes for the back nine
-        If BackNineRadioButton.Checked = blnTrue Or BothRadioButton.Checked = blnTrue Then
+        If BackNineRadioButton.Checked Or BothRadioButton.Checked Then
 
             'Loop through the text boxes on the back nine group box and check to see if data has been entered or not
             If blnError = False Then
@@ -488,10 +482,8 @@ Public Class ScorekeeperForm
     'in the current file that is open (by disabling the text boxes from entering in data)
     Private Sub FileScoresMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileScoresMenuItem.Click
 
-        Const blnTrue As Boolean = True
-
         'You must open a file that has scores in it to view the best scores
-        If IdNameLabel.Visible = blnTrue Then
+        If IdNameLabel.Visible Then
             ' IdNameLabel is hidden at startup and shown only by File New or File Open, so it
             ' serves as the open file test.
             SharedClass.blnEvaluateScores = False
