@@ -42,14 +42,14 @@ Public Class ScorekeeperForm
         'Clear all of the old scores from the text boxes in the front nine group box
         For Each ctrControl In FrontNineGroupBox.Controls
             If TypeOf ctrControl Is TextBox Then
-                CType(ctrControl, TextBox).Text = ""
+                ctrControl.Text = ""
             End If
         Next
 
         'Clear all of the old scores from the text boxes in the back nine gropu box
         For Each ctrControl In BackNineGroupBox.Controls
             If TypeOf ctrControl Is TextBox Then
-                CType(ctrControl, TextBox).Text = ""
+                ctrControl.Text = ""
             End If
         Next
 
