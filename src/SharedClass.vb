@@ -8,6 +8,6 @@ Public Class SharedClass
     ''' Upper bound 20 gives 21 entries, indexes 0 through 20.
     ''' </summary>
     Public Shared strScores(20) As String
-    Public Shared blnEvaluateScores As Object = True
+    Public Shared blnEvaluateScores As Boolean = True
 
 End Class
