@@ -15,11 +15,11 @@ Public Class BestScoresForm
                        ByVal e As System.EventArgs) Handles Me.Load
         'this is the event for the Best_Score form load
         Dim arrLines(20) As String
-        'this array will hold every line of data from the text file 'file.txt
+        'this array will hold every score line of the open .golf file
         Dim StreamReaderFile As IO.StreamReader 'reads the information from textfile
 
         StreamReaderFile = IO.File.OpenText(SharedClass.strFileName)
-        'the open text method opens the file named file.txt for reading
+        'the open text method opens the file named in SharedClass.strFileName for reading
 
         StreamReaderFile.ReadLine()
         ' The file layout is one line for the name, one for the course, then 18 hole scores, the
@@ -33,11 +33,11 @@ Public Class BestScoresForm
             ' below.
             arrLines(intCount) = StreamReaderFile.ReadLine()
         Next
-        'this loop goes through the text file file.txt and puts each
+        'this loop goes through the .golf file and puts each
         'line into an element of the array
 
         StreamReaderFile.Close()
-        'this method closes file.txt
+        'this method closes the file
 
         'the if statement checks to see if you are trying to evaluate 'new
         'scores or just want to see the best scores from your file
@@ -519,7 +519,7 @@ Public Class BestScoresForm
             newStreamWriterFile.WriteLine(CourseTotalLabel.Text)
 
 
-            'this method closes file.txt
+            'this method closes the file
             newStreamWriterFile.Close()
         End If
 
